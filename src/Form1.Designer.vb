@@ -127,6 +127,7 @@ Partial Class Form1
         'txt_B_In
         '
         Me.txt_B_In.Location = New System.Drawing.Point(199, 49)
+        Me.txt_B_In.MaxLength = 3
         Me.txt_B_In.Name = "txt_B_In"
         Me.txt_B_In.Size = New System.Drawing.Size(60, 20)
         Me.txt_B_In.TabIndex = 2
@@ -136,6 +137,7 @@ Partial Class Form1
         'txt_G_In
         '
         Me.txt_G_In.Location = New System.Drawing.Point(134, 49)
+        Me.txt_G_In.MaxLength = 3
         Me.txt_G_In.Name = "txt_G_In"
         Me.txt_G_In.Size = New System.Drawing.Size(60, 20)
         Me.txt_G_In.TabIndex = 1
@@ -145,6 +147,7 @@ Partial Class Form1
         'txt_R_In
         '
         Me.txt_R_In.Location = New System.Drawing.Point(69, 48)
+        Me.txt_R_In.MaxLength = 3
         Me.txt_R_In.Name = "txt_R_In"
         Me.txt_R_In.Size = New System.Drawing.Size(60, 20)
         Me.txt_R_In.TabIndex = 0
@@ -155,6 +158,7 @@ Partial Class Form1
         Me.txt_KR_In.AcceptsReturn = True
         Me.txt_KR_In.AcceptsTab = True
         Me.txt_KR_In.Location = New System.Drawing.Point(67, 48)
+        Me.txt_KR_In.MaxLength = 8
         Me.txt_KR_In.Name = "txt_KR_In"
         Me.txt_KR_In.Size = New System.Drawing.Size(61, 20)
         Me.txt_KR_In.TabIndex = 0
@@ -314,6 +318,7 @@ Partial Class Form1
         'txt_KB_In
         '
         Me.txt_KB_In.Location = New System.Drawing.Point(197, 49)
+        Me.txt_KB_In.MaxLength = 8
         Me.txt_KB_In.Name = "txt_KB_In"
         Me.txt_KB_In.Size = New System.Drawing.Size(61, 20)
         Me.txt_KB_In.TabIndex = 2
@@ -322,6 +327,7 @@ Partial Class Form1
         'txt_KG_In
         '
         Me.txt_KG_In.Location = New System.Drawing.Point(132, 49)
+        Me.txt_KG_In.MaxLength = 8
         Me.txt_KG_In.Name = "txt_KG_In"
         Me.txt_KG_In.Size = New System.Drawing.Size(61, 20)
         Me.txt_KG_In.TabIndex = 1

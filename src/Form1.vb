@@ -21,9 +21,9 @@ Public Class Form1
     ''' <summary>
     ''' KR_In × 255, rounded to a whole number.
     ''' </summary>
-    Public R_Out As Integer = 0
-    Public G_Out As Integer = 0
-    Public B_Out As Integer = 0
+    Public R_Out As Long = 0
+    Public G_Out As Long = 0
+    Public B_Out As Long = 0
     ''' <summary>
     ''' Last whole number parsed from its box, expected in 0 to 255.
     ''' </summary>
@@ -83,20 +83,23 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Also captures on click, so the restore value is the text at the moment of the click.
+    ''' Also captures on click, so the restore value is the text at the moment of the click, as long
+    ''' as that text is in range.
     ''' </summary>
     Private Sub txt_KR_In_Click(ByVal sender As Object, ByVal e As EventArgs) Handles txt_KR_In.Click
         'Select all the text and make it blue when the
         'TextBox Control receives a click.
         txt_KR_In.SelectAll()
 
-        'Saves previous value for use with false inputs:
-        KR_tmp = Val(txt_KR_In.Text)
+        'Saves previous value for use with false inputs, unless it is one itself:
+        If Val(txt_KR_In.Text) >= 0 And Val(txt_KR_In.Text) <= 1 Then
+            KR_tmp = Val(txt_KR_In.Text)
+        End If
 
     End Sub
 
     Private Sub txt_KR_In_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_KR_In.KeyPress
-        Dim ValidString As String = "0123456789."
+        Dim ValidString As String = "0123456789." & vbBack
         ' IndexOf returns -1 for any character outside the list, and Handled = True drops that
         ' keystroke. Values made only of allowed characters, such as 2.5, still rely on the range
         ' check in Leave.
@@ -107,7 +110,7 @@ Public Class Form1
 
     ''' <summary>
     ''' Val reads only the leading number and gives 0 for empty text, so "0.5.5" counts as 0.5.
-    ''' Assigning the Double product to an Integer rounds half to even: 0.5 gives 127.5, shown as
+    ''' Assigning the Double product to a Long rounds half to even: 0.5 gives 127.5, shown as
     ''' 128, and 0.7 gives 178.5, shown as 178.
     ''' </summary>
     Private Sub txt_KR_In_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txt_KR_In.TextChanged
@@ -153,12 +156,14 @@ Public Class Form1
         'TextBox Control receives a click.
         txt_KG_In.SelectAll()
 
-        'Saves previous value for use with false inputs:
-        KG_tmp = Val(txt_KG_In.Text)
+        'Saves previous value for use with false inputs, unless it is one itself:
+        If Val(txt_KG_In.Text) >= 0 And Val(txt_KG_In.Text) <= 1 Then
+            KG_tmp = Val(txt_KG_In.Text)
+        End If
     End Sub
 
     Private Sub txt_KG_In_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_KG_In.KeyPress
-        Dim ValidString As String = "0123456789."
+        Dim ValidString As String = "0123456789." & vbBack
         If ValidString.IndexOf(e.KeyChar) = -1 Then
             e.Handled = True
         End If
@@ -206,12 +211,14 @@ Public Class Form1
         'TextBox Control receives a click.
         txt_KB_In.SelectAll()
 
-        'Saves previous value for use with false inputs:
-        KB_tmp = Val(txt_KB_In.Text)
+        'Saves previous value for use with false inputs, unless it is one itself:
+        If Val(txt_KB_In.Text) >= 0 And Val(txt_KB_In.Text) <= 1 Then
+            KB_tmp = Val(txt_KB_In.Text)
+        End If
     End Sub
 
     Private Sub txt_KB_In_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_KB_In.KeyPress
-        Dim ValidString As String = "0123456789."
+        Dim ValidString As String = "0123456789." & vbBack
         If ValidString.IndexOf(e.KeyChar) = -1 Then
             e.Handled = True
         End If
@@ -259,14 +266,16 @@ Public Class Form1
         'TextBox Control receives a click.
         txt_R_In.SelectAll()
 
-        'Saves previous value for use with false inputs:
-        R_tmp = Val(txt_R_In.Text)
+        'Saves previous value for use with false inputs, unless it is one itself:
+        If Val(txt_R_In.Text) >= 0 And Val(txt_R_In.Text) <= 255 Then
+            R_tmp = Val(txt_R_In.Text)
+        End If
 
     End Sub
 
     Private Sub txt_R_In_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_R_In.KeyPress
         ' No decimal point is listed, so only whole numbers can be typed in the RGB boxes.
-        Dim ValidString As String = "0123456789"
+        Dim ValidString As String = "0123456789" & vbBack
         If ValidString.IndexOf(e.KeyChar) = -1 Then
             e.Handled = True
         End If
@@ -315,12 +324,14 @@ Public Class Form1
         'TextBox Control receives a click.
         txt_G_In.SelectAll()
 
-        'Saves previous value for use with false inputs:
-        G_tmp = Val(txt_G_In.Text)
+        'Saves previous value for use with false inputs, unless it is one itself:
+        If Val(txt_G_In.Text) >= 0 And Val(txt_G_In.Text) <= 255 Then
+            G_tmp = Val(txt_G_In.Text)
+        End If
     End Sub
 
     Private Sub txt_G_In_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_G_In.KeyPress
-        Dim ValidString As String = "0123456789"
+        Dim ValidString As String = "0123456789" & vbBack
         If ValidString.IndexOf(e.KeyChar) = -1 Then
             e.Handled = True
         End If
@@ -369,13 +380,15 @@ Public Class Form1
         'TextBox Control receives a click.
         txt_B_In.SelectAll()
 
-        'Saves previous value for use with false inputs:
-        B_tmp = (Val(txt_B_In.Text))
+        'Saves previous value for use with false inputs, unless it is one itself:
+        If Val(txt_B_In.Text) >= 0 And Val(txt_B_In.Text) <= 255 Then
+            B_tmp = (Val(txt_B_In.Text))
+        End If
     End Sub
 
 
     Private Sub txt_B_In_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txt_B_In.KeyPress
-        Dim ValidString As String = "0123456789"
+        Dim ValidString As String = "0123456789" & vbBack
         If ValidString.IndexOf(e.KeyChar) = -1 Then
             e.Handled = True
         End If
@@ -387,7 +400,7 @@ Public Class Form1
     Private Sub txt_B_In_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles txt_B_In.TextChanged
         'Parse new round values, store and display on screen:
         KB_Out = Val(txt_B_In.Text) / 255
-        KRGB_Out = KR_Out.ToString("0.000000") + "  " + KG_Out.ToString("0.000000") + "  " + KB_Out.ToString("0.000000") + "  1"
+        KRGB_Out = KR_Out.ToString("0.000000") + "   " + KG_Out.ToString("0.000000") + "   " + KB_Out.ToString("0.000000") + "   1"
         txt_KRGB_Out.Text = KRGB_Out
         B_In = Val(txt_B_In.Text)
     End Sub

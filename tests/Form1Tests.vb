@@ -29,10 +29,12 @@ Public Class Form1Tests
 
     ''' <summary>
     ''' Focuses the box, replaces its text, then moves focus to another box, so GotFocus and Leave run.
+    ''' With clickAgain, the box is clicked once more before focus moves.
     ''' </summary>
-    Private Sub Enter(name As String, text As String, leaveTo As String)
+    Private Sub Enter(name As String, text As String, leaveTo As String, Optional clickAgain As Boolean = False)
         Box(name).Focus()
         Box(name).Text = text
+        If clickAgain Then GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(Box(name), {EventArgs.Empty})
         Box(leaveTo).Focus()
     End Sub
 
@@ -53,7 +55,7 @@ Public Class Form1Tests
         Assert.Equal("0.501961   0.000000   0.000000   1", Box("txt_KRGB_Out").Text)
         Box("txt_G_In").Text = "51"
         Box("txt_B_In").Text = "255"
-        Assert.Equal("0.501961  0.200000  1.000000  1", Box("txt_KRGB_Out").Text)
+        Assert.Equal("0.501961   0.200000   1.000000   1", Box("txt_KRGB_Out").Text)
     End Sub
 
     <Fact>
@@ -61,13 +63,16 @@ Public Class Form1Tests
         Dim names = {"txt_R_In", "txt_G_In", "txt_B_In"}
         For i = 0 To 2
             Assert.True(KeyPassed(names(i), "7"c))
+            Assert.True(KeyPassed(names(i), ControlChars.Back))
             Assert.False(KeyPassed(names(i), "a"c))
             Assert.False(KeyPassed(names(i), "."c))
             Enter(names(i), "100", names((i + 1) Mod 3))
             Enter(names(i), "300", names((i + 1) Mod 3))
             Assert.Equal("100", Box(names(i)).Text)
+            Enter(names(i), "300", names((i + 1) Mod 3), clickAgain:=True)
+            Assert.Equal("100", Box(names(i)).Text)
         Next
-        Assert.Equal("0.392157  0.392157  0.392157  1", Box("txt_KRGB_Out").Text)
+        Assert.Equal("0.392157   0.392157   0.392157   1", Box("txt_KRGB_Out").Text)
     End Sub
 
     <Fact>
@@ -86,10 +91,13 @@ Public Class Form1Tests
         For i = 0 To 2
             Assert.True(KeyPassed(names(i), "5"c))
             Assert.True(KeyPassed(names(i), "."c))
+            Assert.True(KeyPassed(names(i), ControlChars.Back))
             Assert.False(KeyPassed(names(i), "a"c))
             Enter(names(i), "0.25", names((i + 1) Mod 3))
             Assert.Equal("0.250000", Box(names(i)).Text)
             Enter(names(i), "2.5", names((i + 1) Mod 3))
+            Assert.Equal("0.250000", Box(names(i)).Text)
+            Enter(names(i), "2.5", names((i + 1) Mod 3), clickAgain:=True)
             Assert.Equal("0.250000", Box(names(i)).Text)
         Next
         Assert.Equal("64", Box("txt_R_Out").Text)
