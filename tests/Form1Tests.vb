@@ -38,15 +38,22 @@ Public Class Form1Tests
         Box(leaveTo).Focus()
     End Sub
 
-    <Fact>
-    Public Sub StartFillsTheBoxesWithZeros()
+    ''' <summary>
+    ''' Checks that every box, on both sides, shows zero in its own format.
+    ''' </summary>
+    Private Sub AssertAllZeros()
+        For Each name In {"txt_R_In", "txt_G_In", "txt_B_In", "txt_R_Out", "txt_G_Out", "txt_B_Out"}
+            Assert.Equal("0", Box(name).Text)
+        Next
         For Each name In {"txt_KR_In", "txt_KG_In", "txt_KB_In"}
             Assert.Equal("0.000000", Box(name).Text)
         Next
-        For Each name In {"txt_R_Out", "txt_G_Out", "txt_B_Out"}
-            Assert.Equal("0", Box(name).Text)
-        Next
         Assert.Equal("0.000000   0.000000   0.000000   1", Box("txt_KRGB_Out").Text)
+    End Sub
+
+    <Fact>
+    Public Sub StartFillsTheBoxesWithZeros()
+        AssertAllZeros()
     End Sub
 
     <Fact>
@@ -114,13 +121,7 @@ Public Class Form1Tests
             Box(name).Text = "0.8"
         Next
         CType(form.Controls.Find("btn_Reset", True)(0), Button).PerformClick()
-        For Each name In {"txt_R_In", "txt_G_In", "txt_B_In", "txt_R_Out", "txt_G_Out", "txt_B_Out"}
-            Assert.Equal("0", Box(name).Text)
-        Next
-        For Each name In {"txt_KR_In", "txt_KG_In", "txt_KB_In"}
-            Assert.Equal("0.000000", Box(name).Text)
-        Next
-        Assert.Equal("0.000000   0.000000   0.000000   1", Box("txt_KRGB_Out").Text)
+        AssertAllZeros()
     End Sub
 
     <Theory>
