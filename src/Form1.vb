@@ -258,7 +258,7 @@ Public Class Form1
         txt_R_In.SelectAll()
 
         'Saves previous value for use with false inputs:
-        R_tmp = (Val(txt_R_In.Text))
+        R_tmp = Val(txt_R_In.Text)
     End Sub
 
     Private Sub txt_R_In_Click(ByVal sender As Object, ByVal e As EventArgs) Handles txt_R_In.Click
@@ -372,7 +372,7 @@ Public Class Form1
         txt_B_In.SelectAll()
 
         'Saves previous value for use with false inputs:
-        B_tmp = (Val(txt_B_In.Text))
+        B_tmp = Val(txt_B_In.Text)
     End Sub
 
     Private Sub txt_B_In_Click(ByVal sender As Object, ByVal e As EventArgs) Handles txt_B_In.Click
@@ -382,7 +382,7 @@ Public Class Form1
 
         'Saves previous value for use with false inputs, unless it is one itself:
         If Val(txt_B_In.Text) >= 0 And Val(txt_B_In.Text) <= 255 Then
-            B_tmp = (Val(txt_B_In.Text))
+            B_tmp = Val(txt_B_In.Text)
         End If
     End Sub
 
