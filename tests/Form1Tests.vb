@@ -39,6 +39,17 @@ Public Class Form1Tests
     End Sub
 
     ''' <summary>
+    ''' Enters an out-of-range value, leaving once straight away and once after a second click, and
+    ''' checks that Leave puts back the value shown before each time.
+    ''' </summary>
+    Private Sub AssertOutOfRangeIsPutBack(name As String, outOfRange As String, leaveTo As String, shown As String)
+        Enter(name, outOfRange, leaveTo)
+        Assert.Equal(shown, Box(name).Text)
+        Enter(name, outOfRange, leaveTo, clickAgain:=True)
+        Assert.Equal(shown, Box(name).Text)
+    End Sub
+
+    ''' <summary>
     ''' Checks that every box, on both sides, shows zero in its own format.
     ''' </summary>
     Private Sub AssertAllZeros()
@@ -74,10 +85,8 @@ Public Class Form1Tests
             Assert.False(KeyPassed(names(i), "a"c))
             Assert.False(KeyPassed(names(i), "."c))
             Enter(names(i), "100", names((i + 1) Mod 3))
-            Enter(names(i), "300", names((i + 1) Mod 3))
             Assert.Equal("100", Box(names(i)).Text)
-            Enter(names(i), "300", names((i + 1) Mod 3), clickAgain:=True)
-            Assert.Equal("100", Box(names(i)).Text)
+            AssertOutOfRangeIsPutBack(names(i), "300", names((i + 1) Mod 3), "100")
         Next
         Assert.Equal("0.392157   0.392157   0.392157   1", Box("txt_KRGB_Out").Text)
     End Sub
@@ -102,10 +111,7 @@ Public Class Form1Tests
             Assert.False(KeyPassed(names(i), "a"c))
             Enter(names(i), "0.25", names((i + 1) Mod 3))
             Assert.Equal("0.250000", Box(names(i)).Text)
-            Enter(names(i), "2.5", names((i + 1) Mod 3))
-            Assert.Equal("0.250000", Box(names(i)).Text)
-            Enter(names(i), "2.5", names((i + 1) Mod 3), clickAgain:=True)
-            Assert.Equal("0.250000", Box(names(i)).Text)
+            AssertOutOfRangeIsPutBack(names(i), "2.5", names((i + 1) Mod 3), "0.250000")
         Next
         Assert.Equal("64", Box("txt_R_Out").Text)
         Enter("txt_KR_In", "", "txt_KG_In")
